@@ -307,18 +307,17 @@ Public Class Form1
 
     ''' <summary>
     ''' Leave encashment exemption is the smallest of bs, the amount in txtLeave and 300000.
-    ''' txtLeave is not annualised. When bs equals a leave amount below 300000, no branch matches
-    ''' and the result stays 0. bs is an Integer, so an amount that is too large throws
+    ''' txtLeave is not annualised. bs is an Integer, so an amount that is too large throws
     ''' OverflowException on assignment.
     ''' </summary>
     Function calc1010aa() As Integer
         ' In Monthly mode this is ten months of basic: 20000 a month gives 200000.
         Dim bs As Integer = Val(txtBS.Text) * 10
         If cbMA.Text = "Annual" Then
-            bs = bs / 12 * 10
+            bs = bs / 12
         End If
 
-        If bs < 300000 And bs < Val(txtLeave.Text) Then
+        If bs < 300000 And bs <= Val(txtLeave.Text) Then
             calc1010aa = bs
         End If
         If Val(txtLeave.Text) < 300000 And Val(txtLeave.Text) < bs Then
@@ -344,9 +343,8 @@ Public Class Form1
 
     ''' <summary>
     ''' Medical exemption is the smallest of the sundry medical allowance, the actual medical cost
-    ''' and 15000. txtMedC is taken as the year's total in both modes. An allowance equal to a cost
-    ''' below 15000 matches no branch, so the result stays 0. The result is also 0 for 2011 or when
-    ''' either amount is 0.
+    ''' and 15000. txtMedC is taken as the year's total in both modes. The result is 0 for 2011 or
+    ''' when either amount is 0.
     ''' </summary>
     Function Calc1017() As Integer
         If Year(cbFY.Text) <> "2011" Then
@@ -361,7 +359,7 @@ Public Class Form1
                     If Val(lblSM.Text) > 15000 And Val(txtMedC.Text) < 15000 Then
                         Calc1017 = Val(txtMedC.Text)
                     End If
-                    If Val(lblSM.Text) <= 15000 And Val(txtMedC.Text) <= 15000 And Val(lblSM.Text) < Val(txtMedC.Text) Then
+                    If Val(lblSM.Text) <= 15000 And Val(txtMedC.Text) <= 15000 And Val(lblSM.Text) <= Val(txtMedC.Text) Then
                         Calc1017 = Val(lblSM.Text)
                     End If
                     If Val(lblSM.Text) <= 15000 And Val(txtMedC.Text) <= 15000 And Val(txtMedC.Text) < Val(lblSM.Text) Then
@@ -378,7 +376,7 @@ Public Class Form1
                     If Val(txtSM.Text) > 15000 And Val(txtMedC.Text) < 15000 Then
                         Calc1017 = Val(txtMedC.Text)
                     End If
-                    If Val(txtSM.Text) <= 15000 And Val(txtMedC.Text) <= 15000 And Val(txtSM.Text) < Val(txtMedC.Text) Then
+                    If Val(txtSM.Text) <= 15000 And Val(txtMedC.Text) <= 15000 And Val(txtSM.Text) <= Val(txtMedC.Text) Then
                         Calc1017 = Val(txtSM.Text)
                     End If
                     If Val(txtSM.Text) <= 15000 And Val(txtMedC.Text) <= 15000 And Val(txtMedC.Text) < Val(txtSM.Text) Then
@@ -437,8 +435,7 @@ Public Class Form1
     ''' HRA exemption is the smallest of three amounts. A is the HRA received for the year. B is the
     ''' rent paid less 10% of basic for the rented months. C is 50% of that basic for the four
     ''' listed cities, or 40% for Others. Val reads the leading number of a cbRentD item such as "3
-    ''' months". Owned premises and 2011 return 0. So does a tie for the smallest value, or a
-    ''' smallest value at or below 0.
+    ''' months". Owned premises and 2011 return 0. So does a smallest value at or below 0.
     ''' </summary>
     Function Calc1013A() As Integer
         If Year(cbFY.Text) <> "2011" Then
@@ -486,9 +483,9 @@ Public Class Form1
                     ' Example: a monthly basic of 20000, HRA of 8000 a month and rent of 100000
                     ' for 12 months in Mumbai give A 96000, B 76000 and C 120000, so the result is
                     ' 76000.
-                    If A < B And A < C And A > 0 Then
+                    If A <= B And A <= C And A > 0 Then
                         Calc1013A = A
-                    ElseIf B < A And B < C And B > 0 Then
+                    ElseIf B < A And B <= C And B > 0 Then
                         Calc1013A = B
                     ElseIf C < A And C < B And C > 0 Then
                         Calc1013A = C

@@ -194,4 +194,34 @@ Public Class Form1Tests
         Assert.Equal(3, Boxes.Count)
         Assert.Equal("0", f.lblHRAExempt.Text)
     End Sub
+
+    <Fact>
+    Sub ExemptionTiesAndAnnualLeaveTakeTheSmallest()
+        Dim f As Form1 = Open()
+        f.cbFY.SelectedItem = "01-Apr-2009"
+        f.cbGender.SelectedItem = "Male"
+        f.cbCity.SelectedItem = "Mumbai"
+        f.txtBS.Text = "20000"
+        f.txtLeave.Text = "200000"
+        f.txtSM.Text = "1000"
+        f.txtMedC.Text = "12000"
+        f.txtHRA.Text = "5000"
+        f.txtRent.Text = "84000"
+        f.cbRentD.SelectedItem = "12 months"
+        f.btnTaxCalc.PerformClick()
+        Assert.Equal("200000", f.lblLeaveExempt.Text)
+        Assert.Equal("12000", f.lblSMExempt.Text)
+        Assert.Equal("60000", f.lblHRAExempt.Text)
+        f.cbMA.SelectedItem = "Annual"
+        f.txtBS.Text = "240000"
+        f.txtLeave.Text = "250000"
+        f.txtSM.Text = "12000"
+        f.cbCity.SelectedItem = "Others"
+        f.txtHRA.Text = "120000"
+        f.txtRent.Text = "120000"
+        f.btnTaxCalc.PerformClick()
+        Assert.Equal("200000", f.lblLeaveExempt.Text)
+        Assert.Equal("12000", f.lblSMExempt.Text)
+        Assert.Equal("96000", f.lblHRAExempt.Text)
+    End Sub
 End Class
