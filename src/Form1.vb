@@ -685,8 +685,8 @@ Public Class Form1
         If cbMA.SelectedIndex = 0 Then
             ' These captions double as the annualised amounts that CalcGTS, Calc1013A, Calc1017,
             ' Calc1014, Calc1014ii and calc105 read in Monthly mode. Val of a caption is 0, so
-            ' after a switch back to Monthly each component counts as 0 until its box is edited
-            ' again.
+            ' after a switch back to Monthly each box that holds an amount is annualised again,
+            ' as its TextChanged handler does, and an empty box keeps its caption.
             lblBS.Text = "Basic Salary"
             lblDA.Text = "Dearness Allowance"
             lblHRA.Text = "HRA"
@@ -695,6 +695,30 @@ Public Class Form1
             lblSM.Text = "Sundry Medical"
             lblEdu.Text = "Education allowance"
             lblConv.Text = "Conveyance"
+            If Len(txtBS.Text) > 0 Then
+                lblBS.Text = Val(txtBS.Text) * 12
+            End If
+            If Len(txtDA.Text) > 0 Then
+                lblDA.Text = Val(txtDA.Text) * 12
+            End If
+            If Len(txtHRA.Text) > 0 Then
+                lblHRA.Text = Val(txtHRA.Text) * 12
+            End If
+            If Len(txtLTA.Text) > 0 Then
+                lblLTA.Text = Val(txtLTA.Text) * 12
+            End If
+            If Len(txtPA.Text) > 0 Then
+                lblPA.Text = Val(txtPA.Text) * 12
+            End If
+            If Len(txtSM.Text) > 0 Then
+                lblSM.Text = Val(txtSM.Text) * 12
+            End If
+            If Len(txtEdu.Text) > 0 Then
+                lblEdu.Text = Val(txtEdu.Text) * 12
+            End If
+            If Len(txtConv.Text) > 0 Then
+                lblConv.Text = Val(txtConv.Text) * 12
+            End If
 
             lblBS.Visible = True
             lblDA.Visible = True

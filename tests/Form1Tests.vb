@@ -79,6 +79,10 @@ Public Class Form1Tests
         Assert.Equal("60000", f.lblDA.Text)
         f.cbMA.SelectedItem = "Annual"
         Assert.False(f.lblBS.Visible Or f.lblDA.Visible)
+        f.cbMA.SelectedItem = "Monthly"
+        Assert.Equal("240000", f.lblBS.Text)
+        Assert.Equal("60000", f.lblDA.Text)
+        Assert.Equal("HRA", f.lblHRA.Text)
     End Sub
 
     <Fact>
